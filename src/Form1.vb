@@ -163,7 +163,7 @@ Public Class Form1
         proc2.StartInfo.FileName = Application.StartupPath & "\tool\Imgextractor.exe"
         ' "system" is the output folder, relative to the current directory. The .journal file
         ' inside it is deleted after extraction.
-        proc2.StartInfo.Arguments = Application.StartupPath & "\system.img system -i"
+        proc2.StartInfo.Arguments = """" & Application.StartupPath & "\system.img" & """" & " system -i"
         If Not cmd.Value Then
             proc2.StartInfo.CreateNoWindow = True
             proc2.StartInfo.UseShellExecute = False
@@ -468,7 +468,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub ButtonX12_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonX12_Click(sender As Object, e As EventArgs) Handles ButtonX12.Click
         Dim openFileDialog As New OpenFileDialog()
         openFileDialog.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
         openFileDialog.Filter = "recovery|recovery.img"
