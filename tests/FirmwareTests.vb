@@ -3,6 +3,7 @@ Imports DevComponents.DotNetBar.Controls
 ''' <summary>The FIRMWARE tab's jobs, each started from its START button with inputs the test makes.</summary>
 Public Class FirmwareTests
 
+    Private Const FileContexts As String = "/system(/.*)? u:object_r:system_file:s0" & vbLf
     Private Shared ReadOnly Leftovers() As String = {"system", "system.img", "system.img.ext4", "system.new.dat", "system.transfer.list", "file_contexts"}
 
     ''' <summary>A folder of files such as a system partition holds.</summary>
@@ -31,7 +32,7 @@ Public Class FirmwareTests
         Dim blocks As Long = New FileInfo(image).Length \ 4096
         File.Copy(image, Path.Combine(inputs, "system.new.dat"))
         File.WriteAllText(Path.Combine(inputs, "system.transfer.list"), "4" & vbLf & blocks & vbLf & "0" & vbLf & "0" & vbLf & "erase 2,0," & blocks & vbLf & "new 2,0," & blocks & vbLf)
-        File.WriteAllText(Path.Combine(inputs, "file_contexts"), "/system(/.*)? u:object_r:system_file:s0" & vbLf)
+        File.WriteAllText(Path.Combine(inputs, "file_contexts"), FileContexts)
         Using form As Form1 = ProgramWindow.Open(Leftovers)
             SetText(form, "txtnewdat", Path.Combine(inputs, "system.new.dat"))
             SetText(form, "txtlist", Path.Combine(inputs, "system.transfer.list"))
@@ -88,7 +89,7 @@ Public Class FirmwareTests
     Public Sub BuildsDatWithTransferList()
         Dim files As String = MakeFiles(InputFolder())
         Using form As Form1 = ProgramWindow.Open(Leftovers)
-            File.WriteAllText("file_contexts", "/system(/.*)? u:object_r:system_file:s0" & vbLf)
+            File.WriteAllText("file_contexts", FileContexts)
             SetText(form, "txtsys", files)
             SetText(form, "lblResult", "64")
             form.RadioButton2.Checked = True
