@@ -137,7 +137,7 @@ Public Class Form1
         Dim proc As New Process
         proc.StartInfo.FileName = Application.StartupPath & "\tool\sdat2img.exe"
         ' Each path is quoted so that spaces survive. The order is list, dat, contexts.
-        proc.StartInfo.Arguments = """" & txtlist.Text & """" & " " & """" & txtnewdat.Text & """" & " " & """" & txtcontexts.Text & """"
+        proc.StartInfo.Arguments = Invoke(Function() """" & txtlist.Text & """" & " " & """" & txtnewdat.Text & """" & " " & """" & txtcontexts.Text & """")
         ' CreateNoWindow only takes effect when UseShellExecute is False. With the cmd switch on,
         ' both keep their defaults and the tool's console is shown.
         If Not cmd.Value Then
@@ -145,7 +145,7 @@ Public Class Form1
             proc.StartInfo.UseShellExecute = False
         End If
 
-        PictureBox1.Image = My.Resources.loader
+        Invoke(Sub() PictureBox1.Image = My.Resources.loader)
         proc.Start()
         ' Blocks this worker thread until sdat2img exits. The rename below needs its finished
         ' output.
@@ -159,7 +159,9 @@ Public Class Form1
         If System.IO.File.Exists(Application.StartupPath & "\system.img") Then
             System.IO.File.Delete(Application.StartupPath & "\system.img")
         End If
-        My.Computer.FileSystem.RenameFile("system.img.ext4", "system.img")
+        If File.Exists("system.img.ext4") Then
+            My.Computer.FileSystem.RenameFile("system.img.ext4", "system.img")
+        End If
         proc2.StartInfo.FileName = Application.StartupPath & "\tool\Imgextractor.exe"
         ' "system" is the output folder, relative to the current directory. The .journal file
         ' inside it is deleted after extraction.
@@ -170,10 +172,11 @@ Public Class Form1
         End If
         proc2.Start()
         proc2.WaitForExit()
-        Start1.Enabled = True
-        Start2.Enabled = True
-        Start3.Enabled = True
-        PictureBox1.Image = My.Resources.done
+        proc2.Close()
+        Invoke(Sub() Start1.Enabled = True)
+        Invoke(Sub() Start2.Enabled = True)
+        Invoke(Sub() Start3.Enabled = True)
+        Invoke(Sub() PictureBox1.Image = My.Resources.done)
         Dim filePath As String = "system\.journal"
         If File.Exists(filePath) Then
             File.Delete(filePath)
@@ -197,8 +200,8 @@ Public Class Form1
     Private Sub BackgroundWorker2_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker2.DoWork
         Dim proc2 As New Process
         proc2.StartInfo.FileName = Application.StartupPath & "\tool\Imgextractor.exe"
-        proc2.StartInfo.Arguments = """" & txtimage.Text & """" & " " & "system" & " " & "-i"
-        PictureBox2.Image = My.Resources.loader
+        proc2.StartInfo.Arguments = Invoke(Function() """" & txtimage.Text & """" & " " & "system" & " " & "-i")
+        Invoke(Sub() PictureBox2.Image = My.Resources.loader)
         If Not cmd.Value Then
             proc2.StartInfo.CreateNoWindow = True
             proc2.StartInfo.UseShellExecute = False
@@ -207,10 +210,10 @@ Public Class Form1
         proc2.Start()
         proc2.WaitForExit()
         proc2.Close()
-        Start1.Enabled = True
-        Start2.Enabled = True
-        Start3.Enabled = True
-        PictureBox2.Image = My.Resources.done
+        Invoke(Sub() Start1.Enabled = True)
+        Invoke(Sub() Start2.Enabled = True)
+        Invoke(Sub() Start3.Enabled = True)
+        Invoke(Sub() PictureBox2.Image = My.Resources.done)
         Dim filePath As String = "system\.journal"
         If File.Exists(filePath) Then
             File.Delete(filePath)
@@ -235,13 +238,13 @@ Public Class Form1
             If RadioButton2.Checked = True Then
                 Exit Sub
             End If
-            If Not File.Exists(Application.StartupPath & "\file_contexts") Then
+        Else
+            ' This branch runs only when make_ext4fs.exe exists. The system.new.dat build needs
+            ' file_contexts beside the program, then the folder is checked before the worker starts.
+            If RadioButton2.Checked = True AndAlso Not File.Exists(Application.StartupPath & "\file_contexts") Then
                 txtsys.Text = "Copy file 'file_contexts' into same fodel"
                 Exit Sub
             End If
-        Else
-            ' This branch runs only when make_ext4fs.exe exists. Here only the folder is checked
-            ' before the worker starts.
             If Not Directory.Exists(txtsys.Text) Then
                 txtsys.Text = "Not Folder"
             Else
@@ -266,13 +269,13 @@ Public Class Form1
             proc3.StartInfo.FileName = Application.StartupPath & "\tool\make_ext4fs.exe"
             ' The size comes from lblResult with "M" appended, for example "2048" becomes "-l
             ' 2048M". file_contexts and system.img are relative to the current directory.
-            proc3.StartInfo.Arguments = " -T 0 -S file_contexts -l " & lblResult.Text & "M" & " " & "-a system system.img" & " " & """" & txtsys.Text & """"
+            proc3.StartInfo.Arguments = Invoke(Function() " -T 0 -S file_contexts -l " & lblResult.Text & "M" & " " & "-a system system.img" & " " & """" & txtsys.Text & """")
             If Not cmd.Value Then
                 proc3.StartInfo.CreateNoWindow = True
                 proc3.StartInfo.UseShellExecute = False
 
             End If
-            PictureBox3.Image = My.Resources.loader
+            Invoke(Sub() PictureBox3.Image = My.Resources.loader)
             proc3.Start()
             proc3.WaitForExit()
             proc3.Close()
@@ -286,8 +289,11 @@ Public Class Form1
                 proc4.StartInfo.CreateNoWindow = True
                 proc4.StartInfo.UseShellExecute = False
             End If
-            proc4.Start()
-            proc4.WaitForExit()
+            If File.Exists(proc4.StartInfo.FileName) Then
+                proc4.Start()
+                proc4.WaitForExit()
+                proc4.Close()
+            End If
 
             Dim proc5 As New Process
             proc5.StartInfo.FileName = Application.StartupPath & "\tool\fciv.exe"
@@ -301,10 +307,11 @@ Public Class Form1
             End If
             proc5.Start()
             proc5.WaitForExit()
-            Start1.Enabled = True
-            Start2.Enabled = True
-            Start3.Enabled = True
-            PictureBox3.Image = My.Resources.done
+            proc5.Close()
+            Invoke(Sub() Start1.Enabled = True)
+            Invoke(Sub() Start2.Enabled = True)
+            Invoke(Sub() Start3.Enabled = True)
+            Invoke(Sub() PictureBox3.Image = My.Resources.done)
         End If
         ' This is a separate If rather than ElseIf. The two radio buttons are exclusive, so only
         ' one branch runs.
@@ -312,19 +319,19 @@ Public Class Form1
 
             Dim proc5 As New Process
             proc5.StartInfo.FileName = Application.StartupPath & "\tool\make_ext4fs.exe"
-            proc5.StartInfo.Arguments = " -s" & " " & "-l " & lblResult.Text & "M" & " " & "-a system system.img" & " " & """" & txtsys.Text & """"
+            proc5.StartInfo.Arguments = Invoke(Function() " -s" & " " & "-l " & lblResult.Text & "M" & " " & "-a system system.img" & " " & """" & txtsys.Text & """")
             If Not cmd.Value Then
                 proc5.StartInfo.CreateNoWindow = True
                 proc5.StartInfo.UseShellExecute = False
             End If
-            PictureBox3.Image = My.Resources.loader
+            Invoke(Sub() PictureBox3.Image = My.Resources.loader)
             proc5.Start()
             proc5.WaitForExit()
             proc5.Close()
-            Start1.Enabled = True
-            Start2.Enabled = True
-            Start3.Enabled = True
-            PictureBox3.Image = My.Resources.done
+            Invoke(Sub() Start1.Enabled = True)
+            Invoke(Sub() Start2.Enabled = True)
+            Invoke(Sub() Start3.Enabled = True)
+            Invoke(Sub() PictureBox3.Image = My.Resources.done)
         End If
 
     End Sub
@@ -363,27 +370,27 @@ Public Class Form1
             proc.StartInfo.UseShellExecute = False
 
         End If
-        PictureBox6.Image = My.Resources.loader
+        Invoke(Sub() PictureBox6.Image = My.Resources.loader)
         proc.Start()
         proc.WaitForExit()
         proc.Close()
-        ' The rename happens only if boot-old.img was there to delete. RenameFile throws if
-        ' boot-new.img is missing or if boot.img already exists.
+        ' boot-old.img is deleted and boot-new.img renamed only when the repack wrote boot-new.img.
+        ' RenameFile throws if boot.img already exists.
         Dim filePath As String = "boot-old.img"
-        If File.Exists(filePath) Then
+        If File.Exists(filePath) AndAlso File.Exists("boot-new.img") Then
             File.Delete(filePath)
             Thread.Sleep(3000)
             My.Computer.FileSystem.RenameFile("boot-new.img", "boot.img")
         End If
 
-        PictureBox6.Image = My.Resources.done
-        PictureBox5.Visible = False
-        PictureBox8.Visible = False
+        Invoke(Sub() PictureBox6.Image = My.Resources.done)
+        Invoke(Sub() PictureBox5.Visible = False)
+        Invoke(Sub() PictureBox8.Visible = False)
         ' After a repack, unpacking is allowed again and repacking is blocked until the next
         ' unpack.
-        Start4.Enabled = True
-        Start6.Enabled = True
-        Start5.Enabled = False
+        Invoke(Sub() Start4.Enabled = True)
+        Invoke(Sub() Start6.Enabled = True)
+        Invoke(Sub() Start5.Enabled = False)
     End Sub
 
     Private Sub tabboot_Click(sender As Object, e As EventArgs) Handles tabboot.Click
@@ -421,17 +428,17 @@ Public Class Form1
 
     Private Sub Start6_Click(sender As Object, e As EventArgs) Handles Start6.Click
         ' bootimg is run without a file name, so recovery is unpacked by renaming it to boot.img.
-        ' An existing boot.img is deleted first because RenameFile will not overwrite it.
-        If File.Exists("boot.img") Then
-            My.Computer.FileSystem.DeleteFile("boot.img")
-
-        End If
+        ' An existing boot.img is deleted just before that rename, because RenameFile will not
+        ' overwrite it.
         If File.Exists("recovery.img") Then
             If Not File.Exists("tool\bootimg.exe") Then
                 MessageBox.Show("Not found ""tool\bootimg.exe""", "Erro")
 
             Else
                 If File.Exists("recovery.img") Then
+                    If File.Exists("boot.img") Then
+                        My.Computer.FileSystem.DeleteFile("boot.img")
+                    End If
                     My.Computer.FileSystem.RenameFile("recovery.img", "boot.img")
                     PictureBox8.Visible = True
                     BackgroundWorker4.RunWorkerAsync()
@@ -459,6 +466,9 @@ Public Class Form1
             Else
                 If File.Exists("recovery.img") Then
 
+                    If File.Exists("boot.img") Then
+                        My.Computer.FileSystem.DeleteFile("boot.img")
+                    End If
                     My.Computer.FileSystem.RenameFile("recovery.img", "boot.img")
                     PictureBox8.Visible = True
                     BackgroundWorker4.RunWorkerAsync()
@@ -547,8 +557,8 @@ Public Class Form1
         Dim proc As New Process
         proc.StartInfo.FileName = Application.StartupPath & "\tool\bootimg.exe"
         proc.StartInfo.Arguments = " --unpack-bootimg"
-        PictureBox5.Image = My.Resources.loader
-        PictureBox8.Image = My.Resources.loader
+        Invoke(Sub() PictureBox5.Image = My.Resources.loader)
+        Invoke(Sub() PictureBox8.Image = My.Resources.loader)
         If Not cmd.Value Then
             proc.StartInfo.CreateNoWindow = True
             proc.StartInfo.UseShellExecute = False
@@ -557,15 +567,15 @@ Public Class Form1
         proc.Start()
         proc.WaitForExit()
         proc.Close()
-        PictureBox5.Image = My.Resources.done
-        PictureBox8.Image = My.Resources.done
-        PictureBox6.Visible = False
-        PictureBox7.Visible = False
+        Invoke(Sub() PictureBox5.Image = My.Resources.done)
+        Invoke(Sub() PictureBox8.Image = My.Resources.done)
+        Invoke(Sub() PictureBox6.Visible = False)
+        Invoke(Sub() PictureBox7.Visible = False)
         ' After an unpack, both unpack buttons are off and both repack buttons are on.
-        Start4.Enabled = False
-        Start6.Enabled = False
-        Start5.Enabled = True
-        Start7.Enabled = True
+        Invoke(Sub() Start4.Enabled = False)
+        Invoke(Sub() Start6.Enabled = False)
+        Invoke(Sub() Start5.Enabled = True)
+        Invoke(Sub() Start7.Enabled = True)
     End Sub
 
     Private Sub Start7_Click(sender As Object, e As EventArgs) Handles Start7.Click
@@ -594,12 +604,12 @@ Public Class Form1
             proc.StartInfo.UseShellExecute = False
 
         End If
-        PictureBox7.Image = My.Resources.loader
+        Invoke(Sub() PictureBox7.Image = My.Resources.loader)
         proc.Start()
         proc.WaitForExit()
         proc.Close()
         Dim filePath As String = "boot-old.img"
-        If File.Exists(filePath) Then
+        If File.Exists(filePath) AndAlso File.Exists("boot-new.img") Then
             File.Delete(filePath)
             Thread.Sleep(3000)
 
@@ -608,10 +618,10 @@ Public Class Form1
             My.Computer.FileSystem.RenameFile("boot-new.img", "recovery.img")
 
         End If
-        PictureBox7.Image = My.Resources.done
-        PictureBox8.Visible = False
-        Start6.Enabled = True
-        Start7.Enabled = False
+        Invoke(Sub() PictureBox7.Image = My.Resources.done)
+        Invoke(Sub() PictureBox8.Visible = False)
+        Invoke(Sub() Start6.Enabled = True)
+        Invoke(Sub() Start7.Enabled = False)
 
     End Sub
 

@@ -67,6 +67,20 @@ Public Class BootTests
     End Sub
 
     <Fact>
+    Public Sub FailedRepackKeepsTheUnpackedImage()
+        Using form As Form1 = ProgramWindow.Open(Leftovers)
+            Unpack(form, BootTab, "txtboot", "Start4")
+            Directory.Delete("ramdisk", True)
+
+            Click(form, "Start5")
+            WaitFor(form.BackgroundWorker5)
+
+            Assert.True(File.Exists("boot-old.img"))
+            Assert.True(Find(Of Button)(form, "Start4").Enabled)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub UnpacksRecoveryAsBoot()
         Using form As Form1 = ProgramWindow.Open(Leftovers)
             Unpack(form, RecoveryTab, "txtrec", "Start6")
@@ -76,6 +90,26 @@ Public Class BootTests
             Assert.Equal("on boot", File.ReadAllText(Path.Combine("ramdisk", "init.rc")))
             Assert.False(Find(Of Button)(form, "Start6").Enabled)
             Assert.True(Find(Of Button)(form, "Start7").Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RecoveryStartThatUnpacksNothingKeepsBootImg()
+        Using form As Form1 = ProgramWindow.Open(Leftovers)
+            ClickTab(form, RecoveryTab)
+            File.Copy(MakeBootImage("boot.img"), "boot.img")
+            SetText(form, "txtrec", "")
+            ClickPastMessage(form, "Start6")
+            Assert.True(File.Exists("boot.img"), "recovery box empty")
+
+            File.Move("tool\bootimg.exe", "bootimg.exe.away")
+            Try
+                File.Copy(MakeBootImage("recovery.img"), "recovery.img")
+                ClickPastMessage(form, "Start6")
+                Assert.True(File.Exists("boot.img"), "tool missing")
+            Finally
+                File.Move("bootimg.exe.away", "tool\bootimg.exe")
+            End Try
         End Using
     End Sub
 

@@ -49,6 +49,26 @@ Public Class FirmwareTests
     End Sub
 
     <Fact>
+    Public Sub FailedConversionEndsWithTheButtonsEnabled()
+        Dim inputs As String = InputFolder()
+        Using form As Form1 = ProgramWindow.Open(Leftovers)
+            File.WriteAllText(Path.Combine(inputs, "system.new.dat"), "")
+            File.WriteAllText(Path.Combine(inputs, "file_contexts"), FileContexts)
+            ' A damaged list: its one range ends before it starts, so sdat2img writes no image.
+            File.WriteAllText(Path.Combine(inputs, "system.transfer.list"), "4" & vbLf & "1" & vbLf & "0" & vbLf & "0" & vbLf & "new 2,1,0" & vbLf)
+            SetText(form, "txtnewdat", Path.Combine(inputs, "system.new.dat"))
+            SetText(form, "txtlist", Path.Combine(inputs, "system.transfer.list"))
+            SetText(form, "txtcontexts", Path.Combine(inputs, "file_contexts"))
+
+            Click(form, "Start1")
+            WaitFor(form.BackgroundWorker1)
+
+            Assert.False(File.Exists("system.img.ext4"))
+            Assert.True(Find(Of Button)(form, "Start1").Enabled)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Android4ExtractsSparseImage()
         Dim inputs As String = InputFolder()
         Dim sparse As String = Path.Combine(inputs, "system.img")
@@ -120,6 +140,10 @@ Public Class FirmwareTests
             Assert.Equal("Not file 'system.transfer.list'", Find(Of TextBox)(form, "txtlist").Text)
             Assert.Equal("Not file", Find(Of TextBox)(form, "txtimage").Text)
             Assert.Equal("Not Folder", Find(Of TextBox)(form, "txtsys").Text)
+            form.RadioButton2.Checked = True
+            SetText(form, "txtsys", inputs)
+            Click(form, "Start3")
+            Assert.Equal("Copy file 'file_contexts' into same fodel", Find(Of TextBox)(form, "txtsys").Text)
             Assert.False(form.BackgroundWorker1.IsBusy OrElse form.BackgroundWorker2.IsBusy OrElse form.BackgroundWorker3.IsBusy)
             Assert.True(Find(Of Button)(form, "Start1").Enabled)
         End Using

@@ -21,6 +21,8 @@ Friend Module ProgramWindow
             If File.Exists(name) Then File.Delete(name)
             If Directory.Exists(name) Then Directory.Delete(name, True)
         Next
+        ' As under a debugger: a control touched from a worker's thread throws.
+        Control.CheckForIllegalCrossThreadCalls = True
         Dim form As New Form1()
         form.Show()
         Application.DoEvents()
@@ -38,6 +40,15 @@ Friend Module ProgramWindow
     Friend Sub Click(form As Form, button As String)
         Find(Of Button)(form, button).PerformClick()
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>Clicks a button whose handler shows a message, and closes the message as a user would.</summary>
+    Friend Sub ClickPastMessage(form As Form, button As String)
+        Using timer As New System.Windows.Forms.Timer()
+            AddHandler timer.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(open) open IsNot form).ToList().ForEach(Sub(open) open.Close())
+            timer.Start()
+            Click(form, button)
+        End Using
     End Sub
 
     ''' <summary>Clicks the entry of the left tab strip that shows the given panel.</summary>
