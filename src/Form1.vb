@@ -173,10 +173,12 @@ Public Class Form1
         proc2.Start()
         proc2.WaitForExit()
         proc2.Close()
-        Invoke(Sub() Start1.Enabled = True)
-        Invoke(Sub() Start2.Enabled = True)
-        Invoke(Sub() Start3.Enabled = True)
-        Invoke(Sub() PictureBox1.Image = My.Resources.done)
+        Invoke(Sub()
+                   Start1.Enabled = True
+                   Start2.Enabled = True
+                   Start3.Enabled = True
+                   PictureBox1.Image = My.Resources.done
+               End Sub)
         Dim filePath As String = "system\.journal"
         If File.Exists(filePath) Then
             File.Delete(filePath)
@@ -210,10 +212,12 @@ Public Class Form1
         proc2.Start()
         proc2.WaitForExit()
         proc2.Close()
-        Invoke(Sub() Start1.Enabled = True)
-        Invoke(Sub() Start2.Enabled = True)
-        Invoke(Sub() Start3.Enabled = True)
-        Invoke(Sub() PictureBox2.Image = My.Resources.done)
+        Invoke(Sub()
+                   Start1.Enabled = True
+                   Start2.Enabled = True
+                   Start3.Enabled = True
+                   PictureBox2.Image = My.Resources.done
+               End Sub)
         Dim filePath As String = "system\.journal"
         If File.Exists(filePath) Then
             File.Delete(filePath)
@@ -308,10 +312,12 @@ Public Class Form1
             proc5.Start()
             proc5.WaitForExit()
             proc5.Close()
-            Invoke(Sub() Start1.Enabled = True)
-            Invoke(Sub() Start2.Enabled = True)
-            Invoke(Sub() Start3.Enabled = True)
-            Invoke(Sub() PictureBox3.Image = My.Resources.done)
+            Invoke(Sub()
+                       Start1.Enabled = True
+                       Start2.Enabled = True
+                       Start3.Enabled = True
+                       PictureBox3.Image = My.Resources.done
+                   End Sub)
         End If
         ' This is a separate If rather than ElseIf. The two radio buttons are exclusive, so only
         ' one branch runs.
@@ -328,10 +334,12 @@ Public Class Form1
             proc5.Start()
             proc5.WaitForExit()
             proc5.Close()
-            Invoke(Sub() Start1.Enabled = True)
-            Invoke(Sub() Start2.Enabled = True)
-            Invoke(Sub() Start3.Enabled = True)
-            Invoke(Sub() PictureBox3.Image = My.Resources.done)
+            Invoke(Sub()
+                       Start1.Enabled = True
+                       Start2.Enabled = True
+                       Start3.Enabled = True
+                       PictureBox3.Image = My.Resources.done
+                   End Sub)
         End If
 
     End Sub
@@ -383,14 +391,16 @@ Public Class Form1
             My.Computer.FileSystem.RenameFile("boot-new.img", "boot.img")
         End If
 
-        Invoke(Sub() PictureBox6.Image = My.Resources.done)
-        Invoke(Sub() PictureBox5.Visible = False)
-        Invoke(Sub() PictureBox8.Visible = False)
-        ' After a repack, unpacking is allowed again and repacking is blocked until the next
-        ' unpack.
-        Invoke(Sub() Start4.Enabled = True)
-        Invoke(Sub() Start6.Enabled = True)
-        Invoke(Sub() Start5.Enabled = False)
+        Invoke(Sub()
+                   PictureBox6.Image = My.Resources.done
+                   PictureBox5.Visible = False
+                   PictureBox8.Visible = False
+                   ' After a repack, unpacking is allowed again and repacking is blocked until
+                   ' the next unpack.
+                   Start4.Enabled = True
+                   Start6.Enabled = True
+                   Start5.Enabled = False
+               End Sub)
     End Sub
 
     Private Sub tabboot_Click(sender As Object, e As EventArgs) Handles tabboot.Click
@@ -557,8 +567,10 @@ Public Class Form1
         Dim proc As New Process
         proc.StartInfo.FileName = Application.StartupPath & "\tool\bootimg.exe"
         proc.StartInfo.Arguments = " --unpack-bootimg"
-        Invoke(Sub() PictureBox5.Image = My.Resources.loader)
-        Invoke(Sub() PictureBox8.Image = My.Resources.loader)
+        Invoke(Sub()
+                   PictureBox5.Image = My.Resources.loader
+                   PictureBox8.Image = My.Resources.loader
+               End Sub)
         If Not cmd.Value Then
             proc.StartInfo.CreateNoWindow = True
             proc.StartInfo.UseShellExecute = False
@@ -567,15 +579,17 @@ Public Class Form1
         proc.Start()
         proc.WaitForExit()
         proc.Close()
-        Invoke(Sub() PictureBox5.Image = My.Resources.done)
-        Invoke(Sub() PictureBox8.Image = My.Resources.done)
-        Invoke(Sub() PictureBox6.Visible = False)
-        Invoke(Sub() PictureBox7.Visible = False)
-        ' After an unpack, both unpack buttons are off and both repack buttons are on.
-        Invoke(Sub() Start4.Enabled = False)
-        Invoke(Sub() Start6.Enabled = False)
-        Invoke(Sub() Start5.Enabled = True)
-        Invoke(Sub() Start7.Enabled = True)
+        Invoke(Sub()
+                   PictureBox5.Image = My.Resources.done
+                   PictureBox8.Image = My.Resources.done
+                   PictureBox6.Visible = False
+                   PictureBox7.Visible = False
+                   ' After an unpack, both unpack buttons are off and both repack buttons are on.
+                   Start4.Enabled = False
+                   Start6.Enabled = False
+                   Start5.Enabled = True
+                   Start7.Enabled = True
+               End Sub)
     End Sub
 
     Private Sub Start7_Click(sender As Object, e As EventArgs) Handles Start7.Click
@@ -618,10 +632,12 @@ Public Class Form1
             My.Computer.FileSystem.RenameFile("boot-new.img", "recovery.img")
 
         End If
-        Invoke(Sub() PictureBox7.Image = My.Resources.done)
-        Invoke(Sub() PictureBox8.Visible = False)
-        Invoke(Sub() Start6.Enabled = True)
-        Invoke(Sub() Start7.Enabled = False)
+        Invoke(Sub()
+                   PictureBox7.Image = My.Resources.done
+                   PictureBox8.Visible = False
+                   Start6.Enabled = True
+                   Start7.Enabled = False
+               End Sub)
 
     End Sub
 

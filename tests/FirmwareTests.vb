@@ -25,18 +25,26 @@ Public Class FirmwareTests
         Return Run("debugfs", "-R ""cat " & name & """ """ & image & """")
     End Function
 
+    ''' <summary>
+    ''' Writes a version 4 transfer list of the given blocks and commands, and file_contexts, beside
+    ''' the inputs' system.new.dat, and names the three in the Android 5 boxes.
+    ''' </summary>
+    Private Shared Sub FillAndroid5(form As Form1, inputs As String, blocks As Long, commands As String)
+        File.WriteAllText(Path.Combine(inputs, "system.transfer.list"), "4" & vbLf & blocks & vbLf & "0" & vbLf & "0" & vbLf & commands)
+        File.WriteAllText(Path.Combine(inputs, "file_contexts"), FileContexts)
+        SetText(form, "txtnewdat", Path.Combine(inputs, "system.new.dat"))
+        SetText(form, "txtlist", Path.Combine(inputs, "system.transfer.list"))
+        SetText(form, "txtcontexts", Path.Combine(inputs, "file_contexts"))
+    End Sub
+
     <Fact>
     Public Sub Android5TurnsDatIntoImageAndFolder()
         Dim inputs As String = InputFolder()
         Dim image As String = MakeImage(inputs)
         Dim blocks As Long = New FileInfo(image).Length \ 4096
         File.Copy(image, Path.Combine(inputs, "system.new.dat"))
-        File.WriteAllText(Path.Combine(inputs, "system.transfer.list"), "4" & vbLf & blocks & vbLf & "0" & vbLf & "0" & vbLf & "erase 2,0," & blocks & vbLf & "new 2,0," & blocks & vbLf)
-        File.WriteAllText(Path.Combine(inputs, "file_contexts"), FileContexts)
         Using form As Form1 = ProgramWindow.Open(Leftovers)
-            SetText(form, "txtnewdat", Path.Combine(inputs, "system.new.dat"))
-            SetText(form, "txtlist", Path.Combine(inputs, "system.transfer.list"))
-            SetText(form, "txtcontexts", Path.Combine(inputs, "file_contexts"))
+            FillAndroid5(form, inputs, blocks, "erase 2,0," & blocks & vbLf & "new 2,0," & blocks & vbLf)
 
             Click(form, "Start1")
             WaitFor(form.BackgroundWorker1)
@@ -53,12 +61,8 @@ Public Class FirmwareTests
         Dim inputs As String = InputFolder()
         Using form As Form1 = ProgramWindow.Open(Leftovers)
             File.WriteAllText(Path.Combine(inputs, "system.new.dat"), "")
-            File.WriteAllText(Path.Combine(inputs, "file_contexts"), FileContexts)
             ' A damaged list: its one range ends before it starts, so sdat2img writes no image.
-            File.WriteAllText(Path.Combine(inputs, "system.transfer.list"), "4" & vbLf & "1" & vbLf & "0" & vbLf & "0" & vbLf & "new 2,1,0" & vbLf)
-            SetText(form, "txtnewdat", Path.Combine(inputs, "system.new.dat"))
-            SetText(form, "txtlist", Path.Combine(inputs, "system.transfer.list"))
-            SetText(form, "txtcontexts", Path.Combine(inputs, "file_contexts"))
+            FillAndroid5(form, inputs, 1, "new 2,1,0" & vbLf)
 
             Click(form, "Start1")
             WaitFor(form.BackgroundWorker1)
