@@ -458,18 +458,18 @@ Public Class Form1
             End If
 
         Else
-            Dim A As String
-            Dim B As String
-            B = txtrec.Text
-            A = Application.StartupPath & "\recovery.img"
-            If B = "" Then
+            Dim target As String
+            Dim source As String
+            source = txtrec.Text
+            target = Application.StartupPath & "\recovery.img"
+            If source = "" Then
                 MsgBox("browser recovery.img or copy recovery.img into fodel")
                 Exit Sub
 
             End If
             ' This branch runs only when recovery.img is absent, so the copy does not meet an
-            ' existing target. File.Copy throws if B does not name an existing file.
-            File.Copy(B, A)
+            ' existing target. File.Copy throws if source does not name an existing file.
+            File.Copy(source, target)
             If Not File.Exists("tool\bootimg.exe") Then
                 MessageBox.Show("Not found ""tool\bootimg.exe""", "Erro")
 
@@ -531,16 +531,16 @@ Public Class Form1
             End If
 
         Else
-            Dim A As String
-            Dim B As String
-            B = txtboot.Text
-            A = Application.StartupPath & "\boot.img"
-            If B = "" Then
+            Dim target As String
+            Dim source As String
+            source = txtboot.Text
+            target = Application.StartupPath & "\boot.img"
+            If source = "" Then
                 MsgBox("browser boot.img or copy boot.img into fodel")
                 Exit Sub
 
             End If
-            File.Copy(B, A)
+            File.Copy(source, target)
             If Not File.Exists("tool\bootimg.exe") Then
                 MessageBox.Show("Not found ""tool\bootimg.exe""", "Erro")
 
@@ -675,7 +675,7 @@ Public Class Form1
         ' Maps x linearly from 0 to Width-1 onto 500 to 2560. With a client width of 332, x=0
         ' gives 500, x=331 gives 2560, and x=165 gives about 1526.9. x outside the control is
         ' clamped later in SetValue.
-        Return CSng(MinimumValue + (MaximumValue - MinimumValue) * x / (Slider1.ClientSize.Width - 1))
+        Return MinimumValue + (MaximumValue - MinimumValue) * x / (Slider1.ClientSize.Width - 1)
     End Function
 
     Private Function ValueToX(ByVal value As Single) As Single
